@@ -19,12 +19,17 @@ Public Class FormTests
                                 Select form.Controls("Label" & i).Text)
     End Function
 
+    ' Types the measures into the fields in order and clicks Find Result.
+    Private Shared Sub Enter(form As Form1, ParamArray measures() As String)
+        For i = 0 To measures.Length - 1
+            form.Controls("TextBox" & (i + 1)).Text = measures(i)
+        Next
+        CType(form.Controls("Button1"), Button).PerformClick()
+    End Sub
+
     Private Shared Function Find(shape As String, ParamArray measures() As String) As String
         Using form = Pick(shape)
-            For i = 0 To measures.Length - 1
-                form.Controls("TextBox" & (i + 1)).Text = measures(i)
-            Next
-            CType(form.Controls("Button1"), Button).PerformClick()
+            Enter(form, measures)
             Return form.Controls("lblResult").Text
         End Using
     End Function
@@ -41,9 +46,7 @@ Public Class FormTests
         Using form = Pick("Triangle")
             Assert.Equal("Base,Height", Fields(form))
             Assert.Equal("Area of Triangle:", form.Controls("lblHeading").Text)
-            form.Controls("TextBox1").Text = "6"
-            form.Controls("TextBox2").Text = "4"
-            CType(form.Controls("Button1"), Button).PerformClick()
+            Enter(form, "6", "4")
 
             Choose(form, "Trapezoid")
             Assert.Equal("Base 1,Base 2,Height", Fields(form))

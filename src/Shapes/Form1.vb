@@ -49,20 +49,24 @@ Public Class Form1
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim Answer As Double
-        If (lstShapes.SelectedItem = "Triangle") Then
-            ' Empty or non-numeric text throws InvalidCastException. For example, base 6 and
-            ' height 4 give 12.
-            Answer = (TextBox1.Text * TextBox2.Text) / 2
-        ElseIf (lstShapes.SelectedItem = "Trapezoid") Then
-            ' CDbl is needed here because + on two strings joins the text instead of adding. For
-            ' example, bases 3 and 5 with height 4 give 16.
-            Answer = (CDbl(TextBox1.Text) + CDbl(TextBox2.Text)) / 2 * TextBox3.Text
-        ElseIf (lstShapes.SelectedItem = "Circle") Then
-            Answer = Math.PI * TextBox1.Text * TextBox1.Text
-        Else
-            Answer = Math.PI * TextBox1.Text * TextBox1.Text * TextBox2.Text
-        End If
-        lblResult.Text = Answer
+        Try
+            If (lstShapes.SelectedItem = "Triangle") Then
+                ' Empty or non-numeric text throws InvalidCastException, caught below. For
+                ' example, base 6 and height 4 give 12.
+                Answer = (TextBox1.Text * TextBox2.Text) / 2
+            ElseIf (lstShapes.SelectedItem = "Trapezoid") Then
+                ' CDbl is needed here because + on two strings joins the text instead of adding. For
+                ' example, bases 3 and 5 with height 4 give 16.
+                Answer = (CDbl(TextBox1.Text) + CDbl(TextBox2.Text)) / 2 * TextBox3.Text
+            ElseIf (lstShapes.SelectedItem = "Circle") Then
+                Answer = Math.PI * TextBox1.Text * TextBox1.Text
+            Else
+                Answer = Math.PI * TextBox1.Text * TextBox1.Text * TextBox2.Text
+            End If
+            lblResult.Text = Answer
+        Catch ex As InvalidCastException
+            lblResult.Text = "Enter a number in each field."
+        End Try
     End Sub
 
 End Class

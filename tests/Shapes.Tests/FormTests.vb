@@ -65,11 +65,7 @@ Public Class FormTests
         Assert.Equal("16", Find("Trapezoid", "3", "5", "4"))
         Assert.Equal(Math.PI * 4, CDbl(Find("Circle", "2")), 10)
         Assert.Equal(Math.PI * 12, CDbl(Find("Cylinder", "2", "3")), 10)
-    End Sub
-
-    <Fact>
-    Public Sub EmptyFieldThrows()
-        Assert.Throws(Of InvalidCastException)(Sub() Find("Triangle", "", "4"))
+        Assert.Equal("Enter a number in each field.", Find("Triangle", "", "4"))
     End Sub
 
 End Class

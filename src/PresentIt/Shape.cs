@@ -34,7 +34,8 @@ namespace PresentIt
                     // Outlined kinds are hit when the point lies within the band a 20-pixel-wide
                     // pen would paint along the path, so a click about 10 pixels either side of a
                     // thin line still selects it.
-                    t = path.IsOutlineVisible(p.X, p.Y, new Pen(Color.Black, 20f));
+                    using (Pen wide = new Pen(Color.Black, 20f))
+                        t = path.IsOutlineVisible(p.X, p.Y, wide);
                 }
                 else
                 {

@@ -25,7 +25,7 @@ namespace PresentIt
 
         public bool hitTest(Point p)
         {
-            bool t = false;
+            bool hit = false;
             // Any exception from the hit test is swallowed, so the point counts as a miss.
             try
             {
@@ -35,19 +35,19 @@ namespace PresentIt
                     // pen would paint along the path, so a click about 10 pixels either side of a
                     // thin line still selects it.
                     using (Pen wide = new Pen(Color.Black, 20f))
-                        t = path.IsOutlineVisible(p.X, p.Y, wide);
+                        hit = path.IsOutlineVisible(p.X, p.Y, wide);
                 }
                 else
                 {
                     // Any other type is hit only when the point falls inside the path's filled
                     // area.
-                    t = path.IsVisible(p.X, p.Y);
+                    hit = path.IsVisible(p.X, p.Y);
                 }
             }
             catch (Exception)
             {
             }
-            return t;
+            return hit;
         }
     }
 }
